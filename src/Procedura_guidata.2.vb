@@ -69,6 +69,7 @@ Partial Public Class Procedura_guidata
         Label_versione.Text = String.Format("VER {0}.{1}{2}", ver.Major, ver.Minor, ver.Build)
 
         wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
+        ra_values = clsINI.INI_LEGGI(default_ini, "AUTOMATIC SEARCH")
 
     End Sub
 
@@ -298,7 +299,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ''' <summary>
-    ''' Every path returns False. A responding device only ends the loop early.
+    ''' Returns True when a module answers at one of the ports, False otherwise.
     ''' </summary>
     Private Function ricercaOffline() As Boolean
         Dim board_table() As String = New String() {}
@@ -317,7 +318,7 @@ Partial Public Class Procedura_guidata
                 ' These are fixed probe settings: 2400 baud, parity index 0 and address 1.
                 If checkConnected(board_table(i), 2400, 0, 1) Then
                     txtStato.Text = My.Resources.StNonConnesso
-                    Return False
+                    Return True
                 End If
             Next
         End If
@@ -483,8 +484,8 @@ Partial Public Class Procedura_guidata
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
             Else
-                stato = 6
-                Stato6()
+                stato = 13
+                stato13()
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
 

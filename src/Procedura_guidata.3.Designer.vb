@@ -71,4 +71,5 @@ Partial Class Procedura_guidata
     Friend WithEvents GroupBox32 As EasyZC16DI8DO.DratefenGroupBox
     Friend WithEvents GroupBox33 As EasyZC16DI8DO.DratefenGroupBox
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class

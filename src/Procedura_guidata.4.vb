@@ -10,12 +10,12 @@ Partial Public Class Procedura_guidata
             baud = baud.Substring(0, baud.IndexOf(" "))
             pBarReading.Value = 0
             Dim par As IO.Ports.Parity
-            ' Index 0 is None, 1 is Even, and any other index, including no selection, is Odd. The
+            ' Index 0 is None, 2 is Even, and any other index, including no selection, is Odd. The
             ' same mapping is repeated in the counter handlers and must stay in step with the
             ' combo items.
             If cmbModbusParity.SelectedIndex = 0 Then
                 par = IO.Ports.Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 par = IO.Ports.Parity.Even
             Else
                 par = IO.Ports.Parity.Odd
@@ -150,7 +150,7 @@ Partial Public Class Procedura_guidata
                         ControlStyles.OptimizedDoubleBuffer, True)
         Me.UpdateStyles()
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
         Dim fbd As New FolderBrowserDialog
         fbd.Description = My.Resources.WorkDir
@@ -399,7 +399,7 @@ Partial Public Class Procedura_guidata
             Dim par As IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 par = IO.Ports.Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 par = IO.Ports.Parity.Even
             Else
                 par = IO.Ports.Parity.Odd
@@ -437,7 +437,7 @@ Partial Public Class Procedura_guidata
             Dim par As IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 par = IO.Ports.Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 par = IO.Ports.Parity.Even
             Else
                 par = IO.Ports.Parity.Odd

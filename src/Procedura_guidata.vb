@@ -23,8 +23,8 @@ Partial Public Class Procedura_guidata
     ''' Both objects are Nothing until something creates and assigns them. Any call through either
     ''' one before that throws NullReferenceException.
     ''' </summary>
-    Dim mCom As clsSeriale
-    Dim mRtu As clsModbus
+    Dim mCom As New clsSeriale
+    Dim mRtu As New clsModbus
     ''' <summary>
     ''' An array declared without bounds is Nothing, not empty. Reading Length or indexing it before
     ''' it is assigned or ReDim'd throws NullReferenceException.
@@ -47,51 +47,51 @@ Partial Public Class Procedura_guidata
     Dim ricautParity As Integer
     Dim ricautAddr As Integer
     'definizioni generiche
-    Dim sezMain As String
-    Dim keyCounter As String
+    Dim sezMain As String = "MAIN"
+    Dim keyCounter As String = "COUNTER"
 
-    Dim KeyTrackBarNrCampioni As String
+    Dim KeyTrackBarNrCampioni As String = "FILTER SAMPLES"
 
     ''' <summary>
     ''' There are eight preset keys, matching the eight Preset controls and the eight TextBoxCount
     ''' boxes declared below.
     ''' </summary>
-    Dim KeyPresetCount1 As String
-    Dim KeyPresetCount2 As String
-    Dim KeyPresetCount3 As String
-    Dim KeyPresetCount4 As String
-    Dim KeyPresetCount5 As String
-    Dim KeyPresetCount6 As String
-    Dim KeyPresetCount7 As String
-    Dim KeyPresetCount8 As String
-    Dim keyNewMBaddr As String
-    Dim keyNewMBbaud As String
-    Dim keyNewMBparity As String
-    Dim keyNewMBdelay As String
+    Dim KeyPresetCount1 As String = "PRESET1"
+    Dim KeyPresetCount2 As String = "PRESET2"
+    Dim KeyPresetCount3 As String = "PRESET3"
+    Dim KeyPresetCount4 As String = "PRESET4"
+    Dim KeyPresetCount5 As String = "PRESET5"
+    Dim KeyPresetCount6 As String = "PRESET6"
+    Dim KeyPresetCount7 As String = "PRESET7"
+    Dim KeyPresetCount8 As String = "PRESET8"
+    Dim keyNewMBaddr As String = "MODBUS ADDRESS"
+    Dim keyNewMBbaud As String = "MODBUS BAUD"
+    Dim keyNewMBparity As String = "MODBUS PARITY"
+    Dim keyNewMBdelay As String = "MODBUS DELAY"
 
-    Dim KeyProtType As String
-    Dim KeyProtParFrom As String
+    Dim KeyProtType As String = "PROTOCOL"
+    Dim KeyProtParFrom As String = "PARAMETERS FROM"
 
-    Dim keyCANAddr As String
-    Dim keyCANBaud As String
+    Dim keyCANAddr As String = "CAN ADDRESS"
+    Dim keyCANBaud As String = "CAN BAUD"
 
-    Dim keyModbusOutFailMode As String
-    Dim keyModbusOutFailTimeout As String
+    Dim keyModbusOutFailMode As String = "MODBUS FAIL MODE"
+    Dim keyModbusOutFailTimeout As String = "MODBUS FAIL TIMEOUT"
 
-    Dim keyErrorModeOut As String
+    Dim keyErrorModeOut As String = "ERROR MODE"
 
     ''' <summary>
     ''' There are eight safe-value keys, matching the eight ComboBoxError boxes and the eight
     ''' ButtonOut buttons declared below.
     ''' </summary>
-    Dim keySafeValue1Out As String
-    Dim keySafeValue2Out As String
-    Dim keySafeValue3Out As String
-    Dim keySafeValue4Out As String
-    Dim keySafeValue5Out As String
-    Dim keySafeValue6Out As String
-    Dim keySafeValue7Out As String
-    Dim keySafeValue8Out As String
+    Dim keySafeValue1Out As String = "SAFE VALUE OUT1"
+    Dim keySafeValue2Out As String = "SAFE VALUE OUT2"
+    Dim keySafeValue3Out As String = "SAFE VALUE OUT3"
+    Dim keySafeValue4Out As String = "SAFE VALUE OUT4"
+    Dim keySafeValue5Out As String = "SAFE VALUE OUT5"
+    Dim keySafeValue6Out As String = "SAFE VALUE OUT6"
+    Dim keySafeValue7Out As String = "SAFE VALUE OUT7"
+    Dim keySafeValue8Out As String = "SAFE VALUE OUT8"
 
     ''' <summary>
     ''' This array is Nothing until assigned. The Integer on the next line is a separate value, and

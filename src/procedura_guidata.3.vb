@@ -349,7 +349,7 @@ Partial Public Class Procedura_guidata
             baud = baud.Substring(0, baud.IndexOf(" "))
             If cmbModbusParity.SelectedIndex = 0 Then
                 serialParity = Parity.None
-            ElseIf (cmbModbusParity.SelectedIndex = 1) Then
+            ElseIf (cmbModbusParity.SelectedIndex = 2) Then
                 serialParity = Parity.Even
             Else
                 serialParity = Parity.Odd
