@@ -3,7 +3,7 @@
 # shim; lays down the settings folder and file when they are missing (an installer's part); links a
 # socat pty pair, the program's end as $PORT (default /dev/ttyUSB0); starts the stand-in on the other
 # end and then the program. Arguments go to the stand-in: address first, then line= and registers,
-# e.g. `bash stubs/start.sh 3 line=/dev/ttyUSB0:9600:O 2=5`. Default: 1 line=$PORT:2400:N
+# e.g. `bash stubs/start.sh 3 line=/dev/ttyUSB0:9600 2=5`. Default: 1 line=$PORT:2400
 set -e
 cd "$(dirname "$0")/.."
 PORT=${PORT:-/dev/ttyUSB0}
@@ -14,7 +14,7 @@ ini="$HOME/Dratefen/Easy_ZC_16DI8DO/Easy_ZC_16DI8DO.ini"
 export LD_PRELOAD=$PWD/stubs/bin/modem_shim.so MONO_IOMAP=all
 socat pty,raw,echo=0,link="$PORT" pty,raw,echo=0,link=/tmp/zc16di8do-module &
 sleep 1
-[ $# -gt 0 ] || set -- 1 "line=$PORT:2400:N"
+[ $# -gt 0 ] || set -- 1 "line=$PORT:2400"
 mono stubs/ModuleStandIn/bin/Debug/net48/ModuleStandIn.exe /tmp/zc16di8do-module "$@" &
 mono src/bin/Debug/net48/EasyZC16DI8DO.exe || true
 kill %1 %2

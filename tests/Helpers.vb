@@ -53,11 +53,17 @@ Public Module Ui
                 Seen.Add(f.Text)
                 If TypeOf a Is Integer Then CType(f, frmSelezioneLinguaggio).cmbLingua.SelectedIndex = a : a = DialogResult.OK
             ElseIf TypeOf a Is String Then
-                ' A file or folder dialog: its name box takes the path and its accept button closes it.
+                ' A file or folder dialog: the path goes into its name box or selection, then accept.
                 Seen.Add(f.Text)
-                Dim all = Flatten(f)
-                all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = a
-                all.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+                Dim owner As Object = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                If TypeOf owner Is FolderBrowserDialog Then
+                    CType(owner, FolderBrowserDialog).SelectedPath = a
+                    Flatten(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                Else
+                    Dim fd = GetType(FileDialog)
+                    CType(fd.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = a
+                    fd.GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
+                End If
                 Continue For
             Else
                 Seen.Add(f.Text & ": " & String.Join(" ", Flatten(f).OfType(Of Label).Select(Function(l) l.Text)))
@@ -82,6 +88,8 @@ Public Module Ui
         Run(Sub()
                 Seen.Clear()
                 Answers.Clear()
+                ' The test host is not the program's exe: its data file is in the tests' output.
+                Procedura_guidata.default_ini = IO.Path.Combine(Line.Root, "tests", "bin", "Debug", "net48", "default.zc16di8do")
                 f = New Procedura_guidata()
                 f.Show()
             End Sub)
@@ -122,7 +130,7 @@ End Module
 ''' </summary>
 Public Class Line
     Implements IDisposable
-    Public Shared ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Line).Assembly.Location), "..", "..", "..", ".."))
+    Public Shared ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Line).Assembly.CodeBase).LocalPath), "..", "..", "..", ".."))
     Public ReadOnly Port As String
     Private socat, module_ As Process
     Public Output As New List(Of String)
@@ -130,6 +138,8 @@ Public Class Line
     Public Sub New(ByVal n As Integer, ParamArray standIn() As String)
         Port = "/dev/ttyUSB" & n
         Dim other As String = "/tmp/zc16di8do-test" & n
+        IO.File.Delete(Port)
+        IO.File.Delete(other)
         socat = Process.Start("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", Port, other))
         Dim limit As Date = Now.AddSeconds(5)
         Do While Not (IO.File.Exists(Port) And IO.File.Exists(other)) And Now < limit

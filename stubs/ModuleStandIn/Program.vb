@@ -3,9 +3,9 @@ Imports System.IO.Ports
 ''' Stand-in for the 16-input / 8-output module, which is a device and is not rebuilt here: a Modbus
 ''' RTU slave answering functions 3, 6 and 16 over a map of holding registers that keeps what is
 ''' written, on one end of a socat pty pair.
-''' Arguments: port address [line=PATH:BAUD:PARITY] [REGISTER=VALUE ...]
+''' Arguments: port address [line=PATH:BAUD] [REGISTER=VALUE ...]
 ''' line= names the program's end of the pair: a request is answered only when that end is set to
-''' the module's baud rate and parity (N, O or E), as a real line would need.
+''' the module's baud rate, as a real line would need. A pty keeps no parity, so none is checked.
 ''' </summary>
 Module Program
     Private Declare Function posix_open Lib "libc" Alias "open" (ByVal path As String, ByVal flags As Integer) As Integer
@@ -15,7 +15,7 @@ Module Program
 
     Dim regs(255) As Integer
     Dim address As Integer
-    Dim linePath As String, lineBaud As Integer, lineParity As Char
+    Dim linePath As String, lineBaud As Integer
 
     Sub Main(ByVal args() As String)
         address = CInt(args(1))
@@ -30,7 +30,7 @@ Module Program
             Dim kv() As String = a.Split("="c)
             If kv(0) = "line" Then
                 Dim p() As String = kv(1).Split(":"c)
-                linePath = p(0) : lineBaud = CInt(p(1)) : lineParity = p(2)(0)
+                linePath = p(0) : lineBaud = CInt(p(1))
             Else
                 regs(CInt(kv(0))) = CInt(kv(1)) And &HFFFF
             End If
@@ -71,7 +71,7 @@ Module Program
         If EasyZC16DI8DO.clsModbus.CRC16(f, f.Length - 2) <> f(f.Length - 2) + f(f.Length - 1) * 256 Then Return Nothing
         If f(0) <> address Then Return Nothing
         If Not LineMatches() Then
-            Console.WriteLine("request ignored: the line is not at {0} bps, parity {1}", lineBaud, lineParity)
+            Console.WriteLine("request ignored: the line is not at {0} bps", lineBaud)
             Return Nothing
         End If
         Dim start As Integer = f(2) * 256 + f(3)
@@ -110,7 +110,7 @@ Module Program
     End Function
 
     ''' <summary>
-    ''' Reads the program's end of the pair: baud rate in the speed, parity in PARENB and PARODD.
+    ''' Reads the baud rate of the program's end of the pair.
     ''' </summary>
     Function LineMatches() As Boolean
         If linePath Is Nothing Then Return True
@@ -120,8 +120,6 @@ Module Program
         tcgetattr(fd, t)
         posix_close(fd)
         Dim speeds As New Dictionary(Of Integer, UInteger) From {{2400, 11}, {4800, 12}, {9600, 13}, {19200, 14}, {38400, 15}, {57600, 4097}, {115200, 4098}}
-        Dim cflag As Integer = BitConverter.ToInt32(t, 8)
-        Dim parity As Char = If((cflag And &H100) = 0, "N"c, If((cflag And &H200) = 0, "E"c, "O"c))
-        Return speeds(lineBaud) = cfgetospeed(t) And parity = lineParity
+        Return speeds(lineBaud) = cfgetospeed(t)
     End Function
 End Module
