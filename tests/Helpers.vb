@@ -33,19 +33,32 @@ Public Module Ui
             ready.WaitOne()
         End If
         Dim err As Exception = Nothing
-        host.Invoke(Sub()
-                        Try
-                            a()
-                        Catch ex As Exception
-                            err = ex
-                        End Try
-                    End Sub)
+        Dim r = host.BeginInvoke(Sub()
+                                     Try
+                                         a()
+                                     Catch ex As Exception
+                                         err = ex
+                                     End Try
+                                 End Sub)
+        If Not r.AsyncWaitHandle.WaitOne(90000) Then
+            Throw New TimeoutException("UI thread busy; open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & " modal=" & f.Modal & " " & f.Text)))
+        End If
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
+    Private answered As New HashSet(Of Form)
+
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            AnswerDialogs()
+        Catch ex As Exception
+            Seen.Add(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub AnswerDialogs()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse Not answered.Add(f) Then Continue For
             Dim a As Object = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             If TypeOf f Is frmVisualizzaMessaggio Then
                 Seen.Add(CType(f, frmVisualizzaMessaggio).txtMessaggio.Text)
@@ -68,8 +81,8 @@ Public Module Ui
             Else
                 Seen.Add(f.Text & ": " & String.Join(" ", Flatten(f).OfType(Of Label).Select(Function(l) l.Text)))
             End If
-            Dim btn = Flatten(f).OfType(Of Button).First(Function(b) b.Name = If(a = DialogResult.OK, "btnOK", "btnExit"))
-            btn.PerformClick()
+            Dim btn = Flatten(f).OfType(Of Button).FirstOrDefault(Function(b) b.Name = If(a = DialogResult.OK, "btnOK", "btnExit"))
+            If btn Is Nothing Then f.DialogResult = a Else btn.PerformClick()
         Next
     End Sub
 
