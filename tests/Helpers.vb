@@ -109,6 +109,13 @@ Public Module Ui
         Return f
     End Function
 
+    ''' <summary>Stops the test page's polling, closes the port a connection leaves open, disposes the form.</summary>
+    Public Sub CloseForm(ByVal f As Procedura_guidata)
+        f.Timer4.Stop()
+        CType(GetField(f, "mCom"), clsSeriale).Serial_Close()
+        f.Dispose()
+    End Sub
+
     Public Function GetField(ByVal o As Object, ByVal name As String) As Object
         Return o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(o)
     End Function

@@ -133,8 +133,7 @@ Public Class JobTests
                     f.Preset2.Value = 4321
                     f.Btn_InviaCfg.PerformClick()
                     Assert.Equal(Res.SendOk, Seen.Last())
-                    CType(GetField(f, "mCom"), clsSeriale).Serial_Close()
-                    f.Dispose()
+                    CloseForm(f)
                 End Sub)
             Assert.Equal({0, 4321}, l.Registers(1, 26, 2, 2400, IO.Ports.Parity.None))
         End Using
@@ -295,16 +294,10 @@ Public Class JobTests
                     f.ButtonOut2.PerformClick()
                     f.ButtonOut8.PerformClick()
                     Assert.True(Lit(f.PictureIN17))
-                    Timer4Off(f)
+                    CloseForm(f)
                 End Sub)
             Assert.Equal({1 + 128}, l.Registers(3, 4, 1))
         End Using
-    End Sub
-
-    Public Shared Sub Timer4Off(ByVal f As Procedura_guidata)
-        f.Timer4.Stop()
-        CType(GetField(f, "mCom"), clsSeriale).Serial_Close()
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -332,7 +325,7 @@ Public Class JobTests
                     Assert.Equal(Res.ResetCountOk, Seen.Last())
                 End Sub)
             Assert.Equal({0, 0}, l.Registers(3, 8, 2))
-            Run(Sub() Timer4Off(f))
+            Run(Sub() CloseForm(f))
         End Using
     End Sub
 

@@ -99,8 +99,8 @@ Public Class RuleTests
             Dim f = NewForm()
             JobTests.Connect(f, l, 2, 1, 3)
             Run(Sub()
-                    Dim line = Function() CType(GetField(GetField(f, "mCom"), "port"), SerialPort).Parity
-                    Assert.Equal(Parity.Odd, line())
+                    Dim lineParity = Function() CType(GetField(GetField(f, "mCom"), "port"), SerialPort).Parity
+                    Assert.Equal(Parity.Odd, lineParity())
                     Dim opening() As Func(Of Object) = {
                         Function() CallPrivate(f, "receiveModbus"),
                         Function() CallPrivate(f, "Timer4_Tick", Nothing, EventArgs.Empty),
@@ -110,12 +110,12 @@ Public Class RuleTests
                     For i As Integer = 0 To opening.Length - 1
                         f.cmbModbusParity.SelectedIndex = 2 - i Mod 2
                         opening(i)()
-                        Assert.Equal(If(i Mod 2 = 0, Parity.Even, Parity.Odd), line())
+                        Assert.Equal(If(i Mod 2 = 0, Parity.Even, Parity.Odd), lineParity())
                     Next
                     f.cmbModbusParity.SelectedIndex = 0
                     opening(0)()
-                    Assert.Equal(Parity.None, line())
-                    JobTests.Timer4Off(f)
+                    Assert.Equal(Parity.None, lineParity())
+                    CloseForm(f)
                 End Sub)
         End Using
     End Sub
@@ -153,8 +153,7 @@ Public Class RuleTests
                 Run(Sub()
                         Assert.Equal(baud = 2400, CallPrivate(f, "ricercaOffline"))
                         Assert.Contains(l.Port, f.cmbModbusCom.Items.Cast(Of String))
-                        CType(GetField(f, "mCom"), clsSeriale).Serial_Close()
-                        f.Dispose()
+                        CloseForm(f)
                     End Sub)
             End Using
         Next
