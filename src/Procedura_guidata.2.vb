@@ -317,6 +317,7 @@ Partial Public Class Procedura_guidata
             For i As Integer = 0 To board_table.Length - 1
                 ' These are fixed probe settings: 2400 baud, parity index 0 and address 1.
                 If checkConnected(board_table(i), 2400, 0, 1) Then
+                    cmbModbusCom.SelectedIndex = i
                     txtStato.Text = My.Resources.StNonConnesso
                     Return True
                 End If

@@ -152,12 +152,13 @@ Public Class Line
     Implements IDisposable
     Public Shared ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Line).Assembly.CodeBase).LocalPath), "..", "..", "..", ".."))
     Public ReadOnly Port As String
+    Private ReadOnly other As String
     Private socat, module_ As Process
     Public Output As New List(Of String)
 
     Public Sub New(ByVal n As Integer, ParamArray standIn() As String)
         Port = "/dev/ttyUSB" & n
-        Dim other As String = "/tmp/zc16di8do-test" & n
+        other = "/tmp/zc16di8do-test" & n
         IO.File.Delete(Port)
         IO.File.Delete(other)
         socat = Process.Start("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", Port, other))
@@ -200,5 +201,8 @@ Public Class Line
             Catch
             End Try
         Next
+        ' Killed, socat leaves its links behind: the program would list them as serial ports.
+        IO.File.Delete(Port)
+        IO.File.Delete(other)
     End Sub
 End Class

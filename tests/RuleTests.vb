@@ -147,12 +147,14 @@ Public Class RuleTests
 
     <Fact>
     Public Sub RicercaOffline_FindsOnlyAModuleAtAddress1At2400()
+        ' The port listed first (ttyUSB8) has a module at another address; the one at address 1 is second.
         For Each baud As Integer In {9600, 2400}
-            Using l As New Line(7, "1", "line=PORT:" & baud)
+            Using other As New Line(8, "3", "line=PORT:2400"), l As New Line(7, "1", "line=PORT:" & baud)
                 Dim f = NewForm()
                 Run(Sub()
                         Assert.Equal(baud = 2400, CallPrivate(f, "ricercaOffline"))
-                        Assert.Contains(l.Port, f.cmbModbusCom.Items.Cast(Of String))
+                        Assert.Equal(other.Port, f.cmbModbusCom.Items(0))
+                        If baud = 2400 Then Assert.Equal(l.Port, f.cmbModbusCom.SelectedItem)
                         CloseForm(f)
                     End Sub)
             End Using
