@@ -18,19 +18,27 @@ Public Module Ui
     Public Sub Run(ByVal a As Action)
         If host Is Nothing Then
             Dim ready As New ManualResetEvent(False)
+            Dim failed As Exception = Nothing
             Dim t As New Thread(Sub()
-                                    host = New Control()
-                                    host.CreateControl()
-                                    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                    AddHandler timer.Tick, AddressOf Answer
-                                    timer.Start()
-                                    ready.Set()
-                                    Application.Run()
+                                    Try
+                                        Dim c As New Control()
+                                        c.CreateControl()
+                                        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                        AddHandler timer.Tick, AddressOf Answer
+                                        timer.Start()
+                                        host = c
+                                    Catch ex As Exception
+                                        failed = ex
+                                    Finally
+                                        ready.Set()
+                                    End Try
+                                    If failed Is Nothing Then Application.Run()
                                 End Sub)
             t.IsBackground = True
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             ready.WaitOne()
+            If failed IsNot Nothing Then Throw New Exception("UI thread did not start", failed)
         End If
         Dim err As Exception = Nothing
         Dim r = host.BeginInvoke(Sub()
