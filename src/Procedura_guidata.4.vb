@@ -35,6 +35,7 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
+                Exit Sub
             End If
             pBarReading.Value = 0
 
@@ -207,9 +208,10 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim v As System.Version = Nothing
         Dim url As String = ""
+        Dim tr As System.Xml.XmlTextReader = Nothing
         Try
             Dim uri As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim tr As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(uri)
+            tr = New System.Xml.XmlTextReader(uri)
             ' DTDs in the downloaded file are refused rather than processed.
             tr.DtdProcessing = Xml.DtdProcessing.Prohibit
             tr.MoveToContent()
@@ -250,6 +252,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If tr IsNot Nothing Then tr.Close()
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
     End Sub
@@ -483,6 +486,11 @@ Partial Public Class Procedura_guidata
         Dim rb(1) As Integer
         Timer4.Stop()
         rb = mRtu.Read_Holding_Registers(4, 1)
+        ' No reply leaves the outputs as they are; polling resumes and reports a lost module.
+        If rb.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         ' Only bit 0 of register 4 is toggled, and the other bits are written back unchanged. The
         ' same bit drives PictureIN17 in the poll tick.
         If (rb(0) And 1) Then

@@ -18,6 +18,11 @@ Partial Public Class Procedura_guidata
         ' Register 4 holds the output bits, and each ButtonOutN shown here uses bit N-1. Only
         ' element 0 of the returned array is used.
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        ' No reply leaves the outputs as they are; polling resumes and reports a lost module.
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         ' With Option Strict Off, the masked Integer counts as True when it is nonzero, so this
         ' tests whether output 2's bit is currently on.
         If (buffer_reg(0) And 2) Then
@@ -43,6 +48,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         If (buffer_reg(0) And 4) Then
             buffer_reg(0) = buffer_reg(0) And &HFFFFFFFB
             PictureIN19.BackgroundImage = My.Resources.led_spento
@@ -61,6 +70,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         If (buffer_reg(0) And 8) Then
             buffer_reg(0) = buffer_reg(0) And &HFFFFFFF7
             PictureIN20.BackgroundImage = My.Resources.led_spento
@@ -78,6 +91,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         If (buffer_reg(0) And 16) Then
             buffer_reg(0) = buffer_reg(0) And &HFFFFFFEF
             PictureIN21.BackgroundImage = My.Resources.led_spento
@@ -97,6 +114,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         If (buffer_reg(0) And 32) Then
             buffer_reg(0) = buffer_reg(0) And &HFFFFFFDF
             PictureIN22.BackgroundImage = My.Resources.led_spento
@@ -114,6 +135,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         If (buffer_reg(0) And &H40) Then
             buffer_reg(0) = buffer_reg(0) And &HFFFFFFBF
             PictureIN23.BackgroundImage = My.Resources.led_spento
@@ -131,6 +156,10 @@ Partial Public Class Procedura_guidata
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
+        If buffer_reg.Length = 0 Then
+            Timer4.Start()
+            Exit Sub
+        End If
         ' This is the highest output handled here: bit 7 (&H80), paired with PictureIN24. Example:
         ' &H81 becomes 1 when cleared.
         If (buffer_reg(0) And &H80) Then

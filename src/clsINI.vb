@@ -54,7 +54,7 @@ Public Class clsINI
         Return retVal
     End Function
     ''' <summary>
-    ''' Returns the first matching key's value after the section header, or DefaultValue when
+    ''' Returns the first matching key's value within the section, or DefaultValue when
     ''' nothing matches or the file cannot be read.
     ''' </summary>
     Public Shared Function INIRead(ByVal INIPath As String, ByVal SectionName As String, ByVal KeyName As String, ByVal DefaultValue As String) As String
@@ -66,8 +66,8 @@ Public Class clsINI
                 Dim ss As String = s(i).Trim()
                 'if it has a comment, strip it
                 If ss.IndexOf(";") <> -1 Then ss = ss.Substring(0, ss.IndexOf(";"))
-                If ss.StartsWith("[") AndAlso getSezione(ss) = SectionName Then
-                    found = True
+                If ss.StartsWith("[") Then
+                    found = getSezione(ss) = SectionName
                 ElseIf found AndAlso ss.IndexOf("=") <> -1 Then
                     If getKey(ss) = KeyName Then
                         Return getValue(ss)

@@ -294,9 +294,15 @@ Public Class JobTests
                     f.ButtonOut2.PerformClick()
                     f.ButtonOut8.PerformClick()
                     Assert.True(Lit(f.PictureIN17))
-                    CloseForm(f)
                 End Sub)
             Assert.Equal({1 + 128}, l.Registers(3, 4, 1))
+            CType(GetField(l, "module_"), Process).Kill()
+            Run(Sub()
+                    f.ButtonOut1.PerformClick()
+                    f.ButtonOut8.PerformClick()
+                    Assert.True(f.Timer4.Enabled)
+                    CloseForm(f)
+                End Sub)
         End Using
     End Sub
 

@@ -72,6 +72,7 @@ Public Class RuleTests
             clsINI.INI_SCRIVI(file, "C", "w", "5")
             Assert.Equal({"[A]", "x=3", "; y=9", "k=v", "[B]", "y=2", "z=4", "[C]", "w=5"}, IO.File.ReadAllLines(file))
             Assert.Equal("none", clsINI.INI_LEGGI(file, "B", "k", "none"))
+            Assert.Equal("none", clsINI.INI_LEGGI(file, "A", "y", "none"))
             Assert.Equal("2", clsINI.INI_LEGGI(file, "B", "y", ""))
         Finally
             IO.File.Delete(file)
