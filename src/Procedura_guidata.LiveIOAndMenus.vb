@@ -43,68 +43,68 @@ Partial Public Class Procedura_guidata
             pBarReading.Value = 20
             ' Each array returned by Read_Holding_Registers replaces this one. The indices used
             ' below depend on the count requested in each read, not on the ReDim sizes.
-            Dim VALORI_0_2(-1) As Integer
-            ReDim VALORI_0_2(2)
+            Dim registri(-1) As Integer
+            ReDim registri(2)
             ' Registers 2 to 4 hold the inputs, eight per register in the low byte. Register 2
             ' bits 0-7 drive IN1-IN8, register 3 drives IN9-IN16 and register 4 drives IN17-IN24.
             ' Higher bits are not shown.
-            VALORI_0_2 = mRtu.Read_Holding_Registers(2, 3)
-            If (VALORI_0_2(0) And 1) Then PictureIN1.BackgroundImage = My.Resources.led_acceso Else PictureIN1.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 2) Then PictureIN2.BackgroundImage = My.Resources.led_acceso Else PictureIN2.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 4) Then PictureIN3.BackgroundImage = My.Resources.led_acceso Else PictureIN3.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 8) Then PictureIN4.BackgroundImage = My.Resources.led_acceso Else PictureIN4.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 16) Then PictureIN5.BackgroundImage = My.Resources.led_acceso Else PictureIN5.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 32) Then PictureIN6.BackgroundImage = My.Resources.led_acceso Else PictureIN6.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 64) Then PictureIN7.BackgroundImage = My.Resources.led_acceso Else PictureIN7.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(0) And 128) Then PictureIN8.BackgroundImage = My.Resources.led_acceso Else PictureIN8.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 1) Then PictureIN9.BackgroundImage = My.Resources.led_acceso Else PictureIN9.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 2) Then PictureIN10.BackgroundImage = My.Resources.led_acceso Else PictureIN10.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 4) Then PictureIN11.BackgroundImage = My.Resources.led_acceso Else PictureIN11.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 8) Then PictureIN12.BackgroundImage = My.Resources.led_acceso Else PictureIN12.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 16) Then PictureIN13.BackgroundImage = My.Resources.led_acceso Else PictureIN13.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 32) Then PictureIN14.BackgroundImage = My.Resources.led_acceso Else PictureIN14.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 64) Then PictureIN15.BackgroundImage = My.Resources.led_acceso Else PictureIN15.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(1) And 128) Then PictureIN16.BackgroundImage = My.Resources.led_acceso Else PictureIN16.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 1) Then PictureIN17.BackgroundImage = My.Resources.led_acceso Else PictureIN17.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 2) Then PictureIN18.BackgroundImage = My.Resources.led_acceso Else PictureIN18.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 4) Then PictureIN19.BackgroundImage = My.Resources.led_acceso Else PictureIN19.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 8) Then PictureIN20.BackgroundImage = My.Resources.led_acceso Else PictureIN20.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 16) Then PictureIN21.BackgroundImage = My.Resources.led_acceso Else PictureIN21.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 32) Then PictureIN22.BackgroundImage = My.Resources.led_acceso Else PictureIN22.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 64) Then PictureIN23.BackgroundImage = My.Resources.led_acceso Else PictureIN23.BackgroundImage = My.Resources.led_spento
-            If (VALORI_0_2(2) And 128) Then PictureIN24.BackgroundImage = My.Resources.led_acceso Else PictureIN24.BackgroundImage = My.Resources.led_spento
+            registri = mRtu.Read_Holding_Registers(2, 3)
+            If (registri(0) And 1) Then PictureIN1.BackgroundImage = My.Resources.led_acceso Else PictureIN1.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 2) Then PictureIN2.BackgroundImage = My.Resources.led_acceso Else PictureIN2.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 4) Then PictureIN3.BackgroundImage = My.Resources.led_acceso Else PictureIN3.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 8) Then PictureIN4.BackgroundImage = My.Resources.led_acceso Else PictureIN4.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 16) Then PictureIN5.BackgroundImage = My.Resources.led_acceso Else PictureIN5.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 32) Then PictureIN6.BackgroundImage = My.Resources.led_acceso Else PictureIN6.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 64) Then PictureIN7.BackgroundImage = My.Resources.led_acceso Else PictureIN7.BackgroundImage = My.Resources.led_spento
+            If (registri(0) And 128) Then PictureIN8.BackgroundImage = My.Resources.led_acceso Else PictureIN8.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 1) Then PictureIN9.BackgroundImage = My.Resources.led_acceso Else PictureIN9.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 2) Then PictureIN10.BackgroundImage = My.Resources.led_acceso Else PictureIN10.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 4) Then PictureIN11.BackgroundImage = My.Resources.led_acceso Else PictureIN11.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 8) Then PictureIN12.BackgroundImage = My.Resources.led_acceso Else PictureIN12.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 16) Then PictureIN13.BackgroundImage = My.Resources.led_acceso Else PictureIN13.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 32) Then PictureIN14.BackgroundImage = My.Resources.led_acceso Else PictureIN14.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 64) Then PictureIN15.BackgroundImage = My.Resources.led_acceso Else PictureIN15.BackgroundImage = My.Resources.led_spento
+            If (registri(1) And 128) Then PictureIN16.BackgroundImage = My.Resources.led_acceso Else PictureIN16.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 1) Then PictureIN17.BackgroundImage = My.Resources.led_acceso Else PictureIN17.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 2) Then PictureIN18.BackgroundImage = My.Resources.led_acceso Else PictureIN18.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 4) Then PictureIN19.BackgroundImage = My.Resources.led_acceso Else PictureIN19.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 8) Then PictureIN20.BackgroundImage = My.Resources.led_acceso Else PictureIN20.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 16) Then PictureIN21.BackgroundImage = My.Resources.led_acceso Else PictureIN21.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 32) Then PictureIN22.BackgroundImage = My.Resources.led_acceso Else PictureIN22.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 64) Then PictureIN23.BackgroundImage = My.Resources.led_acceso Else PictureIN23.BackgroundImage = My.Resources.led_spento
+            If (registri(2) And 128) Then PictureIN24.BackgroundImage = My.Resources.led_acceso Else PictureIN24.BackgroundImage = My.Resources.led_spento
 
             pBarReading.Value = 40
-            ReDim VALORI_0_2(4)
-            VALORI_0_2 = mRtu.Read_Holding_Registers(42, 5)
+            ReDim registri(4)
+            registri = mRtu.Read_Holding_Registers(42, 5)
             ' Register 42 equal to 255 means slow counters; any other value is shown as fast.
-            If (VALORI_0_2(0) = 255) Then TextBoxCountersType.Text = My.Resources.TipoContatoriLenti Else TextBoxCountersType.Text = My.Resources.TipoContatoriFast
+            If (registri(0) = 255) Then TextBoxCountersType.Text = My.Resources.TipoContatoriLenti Else TextBoxCountersType.Text = My.Resources.TipoContatoriFast
             ' When registers 44 to 46 read 1, 0, 0, a fixed 2100 is shown. The formula below would
             ' give 4166.7 for a value of 1.
-            If (VALORI_0_2(2) = 1) And (VALORI_0_2(3) = 0) And (VALORI_0_2(4) = 0) Then
+            If (registri(2) = 1) And (registri(3) = 0) And (registri(4) = 0) Then
                 TextBoxFiltro.Text = 2100
             Else
                 ' Shows 1 / (register 44 × 0.00024), so a value of 10 gives 416.7. The product is
                 ' a Double, so a zero register gives infinity rather than an exception.
-                TextBoxFiltro.Text = String.Format("{0:0.0}", 1 / (VALORI_0_2(2) * 0.00024))
+                TextBoxFiltro.Text = String.Format("{0:0.0}", 1 / (registri(2) * 0.00024))
             End If
 
             pBarReading.Value = 60
-            ReDim VALORI_0_2(7)
-            VALORI_0_2 = mRtu.Read_Holding_Registers(8, 8)
+            ReDim registri(7)
+            registri = mRtu.Read_Holding_Registers(8, 8)
             ' Each counter spans two consecutive registers. Counters 1-4 come from registers 8 to
             ' 15, and counters 5-8 (below) come from 16 to 23.
-            TextBoxCount1.Text = CStr(getUnsignedLong(VALORI_0_2, 0))
-            TextBoxCount2.Text = CStr(getUnsignedLong(VALORI_0_2, 2))
-            TextBoxCount3.Text = CStr(getUnsignedLong(VALORI_0_2, 4))
-            TextBoxCount4.Text = CStr(getUnsignedLong(VALORI_0_2, 6))
+            TextBoxCount1.Text = CStr(getUnsignedLong(registri, 0))
+            TextBoxCount2.Text = CStr(getUnsignedLong(registri, 2))
+            TextBoxCount3.Text = CStr(getUnsignedLong(registri, 4))
+            TextBoxCount4.Text = CStr(getUnsignedLong(registri, 6))
 
             pBarReading.Value = 80
-            VALORI_0_2 = mRtu.Read_Holding_Registers(16, 8)
-            TextBoxCount5.Text = CStr(getUnsignedLong(VALORI_0_2, 0))
-            TextBoxCount6.Text = CStr(getUnsignedLong(VALORI_0_2, 2))
-            TextBoxCount7.Text = CStr(getUnsignedLong(VALORI_0_2, 4))
-            TextBoxCount8.Text = CStr(getUnsignedLong(VALORI_0_2, 6))
+            registri = mRtu.Read_Holding_Registers(16, 8)
+            TextBoxCount5.Text = CStr(getUnsignedLong(registri, 0))
+            TextBoxCount6.Text = CStr(getUnsignedLong(registri, 2))
+            TextBoxCount7.Text = CStr(getUnsignedLong(registri, 4))
+            TextBoxCount8.Text = CStr(getUnsignedLong(registri, 6))
 
             pBarReading.Value = 100
             mCom.Serial_Close()
@@ -176,7 +176,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnSendMultipleStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendMultipleStrum.Click
         stato = 11
-        stato_11()
+        stato11()
         nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = False
@@ -187,7 +187,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         ' All three timers are stopped so none of them fires after returning to step 1.
         Timer4.Stop()
         Timer3.Stop()

@@ -277,7 +277,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub stato_11()
+    Private Sub stato11()
 
         If ComboBoxProtType.SelectedIndex = 0 Then
             PictureBoxClonaSW2.BackgroundImage = My.Resources.dip1_off_new
@@ -358,8 +358,8 @@ Partial Public Class Procedura_guidata
                 s = s.Substring(s.IndexOf(",") + 1)
                 s = s.Substring(s.IndexOf(",") + 1)
                 Dim pmin As String = s.Substring(0, s.IndexOf("-"))
-                Dim praddr As String = s.Substring(s.IndexOf("-") + 1)
-                n += CInt(praddr) - CInt(pmin) + 1
+                Dim pmax As String = s.Substring(s.IndexOf("-") + 1)
+                n += CInt(pmax) - CInt(pmin) + 1
             Next
 
             ' ra_total is the number of probes in the whole scan and is the divisor for the
@@ -572,28 +572,28 @@ Partial Public Class Procedura_guidata
         ra_tent += 1
 
         Dim s As String = ra_values(ra_index)
-        Dim bdiam As String = s.Substring(0, s.IndexOf(","))
-        Dim i As Integer = Integer.Parse(bdiam)
+        Dim baud As String = s.Substring(0, s.IndexOf(","))
+        Dim i As Integer = Integer.Parse(baud)
         s = s.Substring(s.IndexOf(",") + 1)
 
         ' The first field is an index into cmbModbusBaud. The baud value is the text before the
         ' space in that item.
-        bdiam = cmbModbusBaud.Items(Integer.Parse(bdiam))
-        bdiam = bdiam.Substring(0, bdiam.IndexOf(" "))
-        Dim pardiam As String = s.Substring(0, s.IndexOf(","))
+        baud = cmbModbusBaud.Items(Integer.Parse(baud))
+        baud = baud.Substring(0, baud.IndexOf(" "))
+        Dim par As String = s.Substring(0, s.IndexOf(","))
         s = s.Substring(s.IndexOf(",") + 1)
-        Dim praddr As String = s.Substring(0, s.IndexOf("-"))
-        Dim prmax As String = s.Substring(s.IndexOf("-") + 1)
+        Dim pmin As String = s.Substring(0, s.IndexOf("-"))
+        Dim pmax As String = s.Substring(s.IndexOf("-") + 1)
         ' ra_newAddr is False at the start of each entry, so the entry's address range is loaded
         ' only once.
         If Not ra_newAddr Then
-            ra_addr = CInt(praddr)
-            ra_addr_max = CInt(prmax)
+            ra_addr = CInt(pmin)
+            ra_addr_max = CInt(pmax)
             ra_newAddr = True
         End If
 
 
-        If checkConnected(ricautComs(ricautIndCom), CInt(bdiam), CInt(pardiam), ra_addr) Then
+        If checkConnected(ricautComs(ricautIndCom), CInt(baud), CInt(par), ra_addr) Then
 
             cmbModbusCom.Items.Clear()
             cmbModbusCom.Items.AddRange(ricautComs)
@@ -602,7 +602,7 @@ Partial Public Class Procedura_guidata
             ' The found settings are copied into the manual-search controls so the later pages use
             ' them.
             cmbModbusBaud.SelectedIndex = i
-            cmbModbusParity.SelectedIndex = CInt(pardiam)
+            cmbModbusParity.SelectedIndex = CInt(par)
             numModbusAddr.Value = ra_addr
 
             stato = 8
@@ -610,7 +610,7 @@ Partial Public Class Procedura_guidata
             btnAvanti.Enabled = False
             nuovaTab()
 
-            visualizzaMsg(My.Resources.ConnessoaZC16DI8DO + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + bdiam + " Parity : " + cmbModbusParity.SelectedItem)
+            visualizzaMsg(My.Resources.ConnessoaZC16DI8DO + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + baud + " Parity : " + cmbModbusParity.SelectedItem)
             showStatoConnesso()
         Else
             ' The search order is address innermost, then ra_values entry, then port. Clearing
