@@ -67,9 +67,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub loadCfgDefFromFile()
         Try
-            Dim fname As String
-
-            fname = default_ini
+            Dim fname As String = default_ini
 
 
             decodeCmb(ComboBoxAbilContatori, clsINI.INI_LEGGI(fname, sezMain, keyCounter, ""))
@@ -135,7 +133,6 @@ Partial Public Class Procedura_guidata
         Dim baud As String
         Dim serialParity As Parity
         Dim registri() As Integer
-        Dim bytes() As Byte
         Try
             ' Closes any port left open so it is reopened with the currently selected port, baud
             ' and parity.
@@ -163,9 +160,6 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
-
-            ReDim registri(-1)
-            ReDim bytes(-1)
 
             ReDim registri(0)
             ' Counter enable uses the same convention: index 0 writes 255, otherwise 0.
@@ -362,9 +356,6 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 300
 
-            ReDim registri(-1)
-
-            ReDim registri(3)
             registri = mRtu.Read_Holding_Registers(42, 3)
             If (registri.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -383,7 +374,6 @@ Partial Public Class Procedura_guidata
 
             mRtu.Timeout = 600
 
-            ReDim registri(15)
             registri = mRtu.Read_Holding_Registers(24, 16)
             If (registri.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -399,7 +389,6 @@ Partial Public Class Procedura_guidata
                 Preset8.Value = getUnsignedLong(registri, 14)
             End If
 
-            ReDim registri(2)
             registri = mRtu.Read_Holding_Registers(40, 2)
             If (registri.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -452,7 +441,6 @@ Partial Public Class Procedura_guidata
                 End If
             End If
 
-            ReDim registri(2)
             registri = mRtu.Read_Holding_Registers(51, 2)
             If (registri.Length = 0) Then
                 rcvModbusError(Nothing)
@@ -461,7 +449,6 @@ Partial Public Class Procedura_guidata
             ComboBoxModbusFailMode.SelectedIndex = registri(0)
             TrackBarTimeoutFail.Value = registri(1)
 
-            ReDim registri(3)
             registri = mRtu.Read_Holding_Registers(47, 4)
             If (registri.Length = 0) Then
                 rcvModbusError(Nothing)

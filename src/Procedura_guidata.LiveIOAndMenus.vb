@@ -4,7 +4,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            Dim baud As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+            Dim baud As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
             ' Baud items are expected as a number followed by a space. Without a space, Substring
             ' gets -1 and throws, and the catch below absorbs it.
             baud = baud.Substring(0, baud.IndexOf(" "))
@@ -24,9 +24,9 @@ Partial Public Class Procedura_guidata
                            baud, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
-            mRtu.Address = CInt(numModbusAddr.Value)
+            mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
-            If Not checkConnected(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), baud, par, CInt(numModbusAddr.Value)) Then
+            If Not checkConnected(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), baud, par, numModbusAddr.Value) Then
                 Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
@@ -41,14 +41,10 @@ Partial Public Class Procedura_guidata
 
             If mCom.Serial_isOpen Then mCom.Serial_Close()
             pBarReading.Value = 20
-            ' Each array returned by Read_Holding_Registers replaces this one. The indices used
-            ' below depend on the count requested in each read, not on the ReDim sizes.
-            Dim registri(-1) As Integer
-            ReDim registri(2)
             ' Registers 2 to 4 hold the inputs, eight per register in the low byte. Register 2
             ' bits 0-7 drive IN1-IN8, register 3 drives IN9-IN16 and register 4 drives IN17-IN24.
             ' Higher bits are not shown.
-            registri = mRtu.Read_Holding_Registers(2, 3)
+            Dim registri() As Integer = mRtu.Read_Holding_Registers(2, 3)
             If (registri(0) And 1) Then PictureIN1.BackgroundImage = My.Resources.led_acceso Else PictureIN1.BackgroundImage = My.Resources.led_spento
             If (registri(0) And 2) Then PictureIN2.BackgroundImage = My.Resources.led_acceso Else PictureIN2.BackgroundImage = My.Resources.led_spento
             If (registri(0) And 4) Then PictureIN3.BackgroundImage = My.Resources.led_acceso Else PictureIN3.BackgroundImage = My.Resources.led_spento
@@ -75,7 +71,6 @@ Partial Public Class Procedura_guidata
             If (registri(2) And 128) Then PictureIN24.BackgroundImage = My.Resources.led_acceso Else PictureIN24.BackgroundImage = My.Resources.led_spento
 
             pBarReading.Value = 40
-            ReDim registri(4)
             registri = mRtu.Read_Holding_Registers(42, 5)
             ' Register 42 equal to 255 means slow counters; any other value is shown as fast.
             If (registri(0) = 255) Then TextBoxCountersType.Text = My.Resources.TipoContatoriLenti Else TextBoxCountersType.Text = My.Resources.TipoContatoriFast
@@ -90,21 +85,20 @@ Partial Public Class Procedura_guidata
             End If
 
             pBarReading.Value = 60
-            ReDim registri(7)
             registri = mRtu.Read_Holding_Registers(8, 8)
             ' Each counter spans two consecutive registers. Counters 1-4 come from registers 8 to
             ' 15, and counters 5-8 (below) come from 16 to 23.
-            TextBoxCount1.Text = CStr(getUnsignedLong(registri, 0))
-            TextBoxCount2.Text = CStr(getUnsignedLong(registri, 2))
-            TextBoxCount3.Text = CStr(getUnsignedLong(registri, 4))
-            TextBoxCount4.Text = CStr(getUnsignedLong(registri, 6))
+            TextBoxCount1.Text = getUnsignedLong(registri, 0)
+            TextBoxCount2.Text = getUnsignedLong(registri, 2)
+            TextBoxCount3.Text = getUnsignedLong(registri, 4)
+            TextBoxCount4.Text = getUnsignedLong(registri, 6)
 
             pBarReading.Value = 80
             registri = mRtu.Read_Holding_Registers(16, 8)
-            TextBoxCount5.Text = CStr(getUnsignedLong(registri, 0))
-            TextBoxCount6.Text = CStr(getUnsignedLong(registri, 2))
-            TextBoxCount7.Text = CStr(getUnsignedLong(registri, 4))
-            TextBoxCount8.Text = CStr(getUnsignedLong(registri, 6))
+            TextBoxCount5.Text = getUnsignedLong(registri, 0)
+            TextBoxCount6.Text = getUnsignedLong(registri, 2)
+            TextBoxCount7.Text = getUnsignedLong(registri, 4)
+            TextBoxCount8.Text = getUnsignedLong(registri, 6)
 
             pBarReading.Value = 100
             mCom.Serial_Close()
@@ -348,8 +342,7 @@ Partial Public Class Procedura_guidata
 
         pBarMult.Value = 0
         pBarMult.Visible = True
-        Dim res As Boolean
-        res = sendModbus(pBarMult, True)
+        Dim res As Boolean = sendModbus(pBarMult, True)
         pBarMult.Value = 0
         pBarMult.Visible = False
         If Not res Then
@@ -397,7 +390,7 @@ Partial Public Class Procedura_guidata
             ' It is restarted on both success and failure.
             Timer4.Stop()
             If mCom.Serial_isOpen Then mCom.Serial_Close()
-            Dim baud As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+            Dim baud As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
             baud = baud.Substring(0, baud.IndexOf(" "))
             Dim par As IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
@@ -411,7 +404,7 @@ Partial Public Class Procedura_guidata
                            baud, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
-            mRtu.Address = CInt(numModbusAddr.Value)
+            mRtu.Address = numModbusAddr.Value
             ' This timeout is shorter than the 1000 ms used by polling.
             mRtu.Timeout = 300
 
@@ -435,7 +428,7 @@ Partial Public Class Procedura_guidata
         Try
             Timer4.Stop()
             If mCom.Serial_isOpen Then mCom.Serial_Close()
-            Dim baud As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+            Dim baud As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
             baud = baud.Substring(0, baud.IndexOf(" "))
             Dim par As IO.Ports.Parity
             If cmbModbusParity.SelectedIndex = 0 Then
@@ -449,7 +442,7 @@ Partial Public Class Procedura_guidata
                            baud, par, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
-            mRtu.Address = CInt(numModbusAddr.Value)
+            mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 300
 
             Dim dia As New frmResetCounters

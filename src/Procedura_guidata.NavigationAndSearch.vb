@@ -94,30 +94,24 @@ Partial Public Class Procedura_guidata
     ''' room for pos + (length+1)\2 values.
     ''' </summary>
     Private Sub buildWord(ByRef reply() As Integer, ByVal pos As Integer, ByVal s As String)
-        Dim bwba As Integer
         Dim i As Integer
         If (s.Length Mod 2 <> 0) Then
             s = s & vbNullChar
         End If
         ' The length is even after padding, so the floating division here is exact.
         For i = 0 To s.Length / 2 - 1
-            bwba = (Asc(s(2 * i + 1)) * 256) + Asc(s(2 * i))
-            reply(pos + i) = bwba
+            reply(pos + i) = (Asc(s(2 * i + 1)) * 256) + Asc(s(2 * i))
         Next
     End Sub
 
     Private Function Right_Shift(ByVal valore As UInteger, ByVal nr_bit As Integer) As UInteger
-        Dim shift As UInteger
         ' This divides by 2^nr_bit, so Right_Shift(&H1234, 8) = &H12.
-        shift = CLng(valore) \ Math.Pow(2, nr_bit)
-        Return shift
+        Return CLng(valore) \ Math.Pow(2, nr_bit)
     End Function
 
     Private Function Left_Shift(ByVal valore As UInteger, ByVal nr_bit As Integer) As UInteger
-        Dim shift As UInteger
-        ' A product above UInteger.MaxValue throws OverflowException on assignment.
-        shift = CLng(valore) * Math.Pow(2, nr_bit)
-        Return shift
+        ' A product above UInteger.MaxValue throws OverflowException on return.
+        Return CLng(valore) * Math.Pow(2, nr_bit)
     End Function
     ''' <summary>
     ''' This closes the port that a successful checkConnected leaves open.
@@ -213,9 +207,7 @@ Partial Public Class Procedura_guidata
         If (TrackBarNrCampioni.Value = 1) Then
             TextBoxFilterLength.Text = 2100
         Else
-            Dim tmp As Double
-            tmp = 1 / (TrackBarNrCampioni.Value * 0.00024)
-            TextBoxFilterLength.Text = tmp
+            TextBoxFilterLength.Text = 1 / (TrackBarNrCampioni.Value * 0.00024)
         End If
     End Sub
 
@@ -302,8 +294,7 @@ Partial Public Class Procedura_guidata
     ''' Returns True when a module answers at one of the ports, False otherwise.
     ''' </summary>
     Private Function ricercaOffline() As Boolean
-        Dim board_table() As String = New String() {}
-        board_table = mCom.Get_Serial()
+        Dim board_table() As String = mCom.Get_Serial()
         ' Ports are tried in descending string order. That order is lexical, so COM9 comes before
         ' COM3, COM10 and COM1.
         Array.Sort(board_table)
@@ -422,8 +413,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
             mRtu.Address = addr
 
-            Dim res() As Integer = New Integer() {}
-            res = mRtu.Read_Holding_Registers(0, 2)
+            Dim res() As Integer = mRtu.Read_Holding_Registers(0, 2)
             If res.Length = 2 Then
                 ' The module is recognised when the high byte of register 0 is 34, so any value
                 ' from 8704 to 8959 matches. Register 1 is kept as fw.
@@ -568,7 +558,7 @@ Partial Public Class Procedura_guidata
         Timer3.Stop()
         ' ra_tent counts probes from 1 and reaches ra_total on the last probe, so the bar ends at
         ' 100. For example, with 20 probes the first tick shows 5.
-        pBarRicercaAut.Value = CInt(ra_tent * 100 / ra_total)
+        pBarRicercaAut.Value = ra_tent * 100 / ra_total
         ra_tent += 1
 
         Dim s As String = ra_values(ra_index)
@@ -655,14 +645,12 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
-            Dim rt As System.Windows.Forms.DialogResult
             Dim filename As String
             Dim sfd As New SaveFileDialog()
             sfd.Title = My.Resources.SelSaveFile
             sfd.InitialDirectory = wkdir
             sfd.Filter = "(*.zc16di8do) | *.zc16di8do"
-            rt = sfd.ShowDialog()
-            If rt = DialogResult.OK Then
+            If sfd.ShowDialog() = DialogResult.OK Then
                 filename = sfd.FileName
                 ' The file is deleted and recreated empty so that keys from an earlier file with
                 ' the same name cannot survive among the new ones.

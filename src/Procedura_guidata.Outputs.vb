@@ -66,7 +66,6 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut4.Click
-        Dim buffer_coil(0) As Object
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
@@ -87,7 +86,6 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut5.Click
-        Dim buffer_coil(0) As Object
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
@@ -110,7 +108,6 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut6.Click
-        Dim buffer_coil(0) As Object
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
@@ -131,7 +128,6 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut7.Click
-        Dim buffer_coil(0) As Object
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)
@@ -152,7 +148,6 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut8.Click
-        Dim buffer_coil(0) As Object
         Dim buffer_reg(1) As Integer
         Timer4.Stop()
         buffer_reg = mRtu.Read_Holding_Registers(4, 1)

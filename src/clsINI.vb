@@ -185,7 +185,6 @@ Public Class clsINI
         Return INIRead(pstrFile, pstrSezione, pstrChiave, pstrDefault)
     End Function
     Public Shared Function INI_LEGGI(ByVal pstrFile As String, ByVal pstrSezione As String) As String()
-        Dim sz(-1) As String
         Return INIRead(pstrFile, pstrSezione)
     End Function
 End Class
