@@ -31,7 +31,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job01_Start_OpensOnWelcomePageWithVersion()
+    Public Sub Start_OpensOnWelcomePageWithVersion()
         Dim f = NewForm()
         Run(Sub()
                 Assert.Equal(0, Stato(f))
@@ -43,7 +43,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_Navigation_NextBackAndHome()
+    Public Sub Navigation_NextBackAndHome()
         Dim f = NewForm()
         Run(Sub()
                 f.btnAvanti.PerformClick()
@@ -64,7 +64,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_ManualConnection_FoundGoesToMenuNotFoundStays()
+    Public Sub ManualConnection_FoundGoesToMenuNotFoundStays()
         Using l As New Line(7, "3", "line=PORT:9600")
             Dim f = NewForm()
             Run(Sub()
@@ -90,7 +90,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_AutomaticSearch_FindsTheModuleAndSetsItsLine()
+    Public Sub AutomaticSearch_FindsTheModuleAndSetsItsLine()
         Using l As New Line(7, "3", "line=PORT:9600")
             Dim f = NewForm()
             Run(Sub()
@@ -119,7 +119,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_Offline_DisablesModuleButtonsAndSendProbesAddress1()
+    Public Sub Offline_DisablesModuleButtonsAndSendProbesAddress1()
         Using l As New Line(7, "1", "line=PORT:2400")
             Dim f = NewForm()
             Run(Sub()
@@ -140,7 +140,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_NewConfiguration_FillsPagesFromDefaults()
+    Public Sub NewConfiguration_FillsPagesFromDefaults()
         Dim f = NewForm()
         Run(Sub()
                 f.btnAvanti.PerformClick()
@@ -171,8 +171,8 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_Job09_SaveToFileAndLoadBack()
-        Dim file As String = Path.Combine(Path.GetTempPath(), "job07.zc16di8do")
+    Public Sub SaveToFileAndLoadBack()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "saved.zc16di8do")
         IO.File.Delete(file)
         Dim f = NewForm()
         Run(Sub()
@@ -210,7 +210,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_Job12_SendToModuleAndToSeveralModules()
+    Public Sub SendToModuleAndToSeveralModules()
         Using l As New Line(7, "3", "line=PORT:9600")
             Dim f = NewForm()
             Connect(f, l, 2, 2, 3)
@@ -244,7 +244,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_Job11_LoadFromModuleThenChangeIt()
+    Public Sub LoadFromModuleThenChangeIt()
         Using l As New Line(7, "3", "line=PORT:9600", "24=2", "25=5", "41=5", "44=20", "48=7", "49=1026", "50=1290", "51=1", "52=40", "42=0")
             Dim f = NewForm()
             Connect(f, l, 2, 2, 3)
@@ -273,7 +273,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_Job14_TestPageShowsInputsCountersAndTogglesOutputs()
+    Public Sub TestPageShowsInputsCountersAndTogglesOutputs()
         Using l As New Line(7, "3", "line=PORT:9600", "2=5", "3=128", "4=2", "8=0", "9=1234", "22=1", "23=0")
             Dim f = NewForm()
             Connect(f, l, 2, 2, 3)
@@ -307,7 +307,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job15_Job16_LoadAndResetCountersAfterConfirmation()
+    Public Sub LoadAndResetCountersAfterConfirmation()
         Using l As New Line(7, "3", "line=PORT:9600", "24=0", "25=99", "9=5")
             Dim f = NewForm()
             Connect(f, l, 2, 2, 3)
@@ -336,7 +336,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job17_Language_ItalianAfterRestart()
+    Public Sub Language_ItalianAfterRestart()
         Dim f = NewForm()
         Directory.CreateDirectory(Path.GetDirectoryName(f.inifile))
         Try
@@ -363,7 +363,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job18_Help_ShowsTheHelpFileForThePage()
+    Public Sub Help_ShowsTheHelpFileForThePage()
         Dim f = NewForm()
         Run(Sub()
                 f.btnHelp.PerformClick()
@@ -375,10 +375,10 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job19_CheckForUpdates_NewerOfferedElseUpToDate()
+    Public Sub CheckForUpdates_NewerOfferedElseUpToDate()
         Dim f = NewForm()
         Dim xml As String = Path.Combine(Path.GetTempPath(), "update.xml")
-        f.inifile = Path.Combine(Path.GetTempPath(), "job19.ini")
+        f.inifile = Path.Combine(Path.GetTempPath(), "updates.ini")
         clsINI.INI_SCRIVI(f.inifile, "GENERAL", "UPDATE", Path.Combine(Line.Root, "stubs", "update.xml"))
         clsINI.INI_SCRIVI(f.inifile, "GENERAL", "UPDATE-NAME", "EASYZC16DI8DO")
         Run(Sub()
@@ -396,10 +396,10 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job20_WorkingFolder_KeptAndUsedByTheDialogs()
+    Public Sub WorkingFolder_KeptAndUsedByTheDialogs()
         Dim dir As String = Path.GetTempPath().TrimEnd("/"c)
         Dim f = NewForm()
-        f.inifile = Path.Combine(dir, "job20.ini")
+        f.inifile = Path.Combine(dir, "workingfolder.ini")
         IO.File.Delete(f.inifile)
         Run(Sub()
                 Answers.Enqueue(dir)
@@ -411,7 +411,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job21_Exit_AsksForConfirmation()
+    Public Sub Exit_AsksForConfirmation()
         Dim f = NewForm()
         Run(Sub()
                 Answers.Enqueue(DialogResult.Cancel)
@@ -424,7 +424,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job22_EasySetupInit_LeavesOnlyTheFileMenu()
+    Public Sub EasySetupInit_LeavesOnlyTheFileMenu()
         Dim f = NewForm()
         Run(Sub()
                 f.EasySetupInit()
