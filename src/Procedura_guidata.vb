@@ -9,39 +9,13 @@ Imports Microsoft.Win32
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field, so these are reachable only inside the form. A
-    ''' String field starts as Nothing, not as an empty string.
-    ''' </summary>
     Dim cult As String
-    ''' <summary>
-    ''' Public, unlike the fields around it, so code holding the form can read or replace it. It
-    ''' stays Nothing until something assigns it.
-    ''' </summary>
     Public inifile As String
-    ''' <summary>
-    ''' Both objects are Nothing until something creates and assigns them. Any call through either
-    ''' one before that throws NullReferenceException.
-    ''' </summary>
     Dim mCom As New clsSeriale
     Dim mRtu As New clsModbus
-    ''' <summary>
-    ''' An array declared without bounds is Nothing, not empty. Reading Length or indexing it before
-    ''' it is assigned or ReDim'd throws NullReferenceException.
-    ''' </summary>
     Dim tabs() As TabPage
-    ''' <summary>
-    ''' An Integer field starts at 0 when the form is created, so 0 is what it reads before any code
-    ''' assigns it.
-    ''' </summary>
     Dim stato As Integer
-    ''' <summary>
-    ''' Like tabs, this array is Nothing until assigned, so code must not index it before then.
-    ''' </summary>
     Dim ricautComs() As String
-    ''' <summary>
-    ''' These Integers all start at 0, so a read before assignment gives 0, not an error.
-    ''' </summary>
     Dim ricautIndCom As Integer
     Dim ricautBaud As Integer
     Dim ricautParity As Integer
@@ -52,10 +26,6 @@ Partial Public Class Procedura_guidata
 
     Dim KeyTrackBarNrCampioni As String = "FILTER SAMPLES"
 
-    ''' <summary>
-    ''' There are eight preset keys, matching the eight Preset controls and the eight TextBoxCount
-    ''' boxes declared below.
-    ''' </summary>
     Dim KeyPresetCount1 As String = "PRESET1"
     Dim KeyPresetCount2 As String = "PRESET2"
     Dim KeyPresetCount3 As String = "PRESET3"
@@ -80,10 +50,6 @@ Partial Public Class Procedura_guidata
 
     Dim keyErrorModeOut As String = "ERROR MODE"
 
-    ''' <summary>
-    ''' There are eight safe-value keys, matching the eight ComboBoxError boxes and the eight
-    ''' ButtonOut buttons declared below.
-    ''' </summary>
     Dim keySafeValue1Out As String = "SAFE VALUE OUT1"
     Dim keySafeValue2Out As String = "SAFE VALUE OUT2"
     Dim keySafeValue3Out As String = "SAFE VALUE OUT3"
@@ -93,36 +59,19 @@ Partial Public Class Procedura_guidata
     Dim keySafeValue7Out As String = "SAFE VALUE OUT7"
     Dim keySafeValue8Out As String = "SAFE VALUE OUT8"
 
-    ''' <summary>
-    ''' This array is Nothing until assigned. The Integer on the next line is a separate value, and
-    ''' nothing in the language keeps it equal to this array's length.
-    ''' </summary>
     Dim VALIs() As Integer
     Dim dimVALIS As Integer
-    ''' <summary>
-    ''' A Byte holds eight bits, values 0 to 255. With integer checks on, Byte arithmetic that
-    ''' passes 255 throws OverflowException, and so does CByte on an Integer such as 256.
-    ''' </summary>
     Dim FiltMask18 As Byte
 
     Dim wkdir As String
-    ''' <summary>
-    ''' Also Nothing until assigned, so index and count checks must not read it first.
-    ''' </summary>
     Dim ra_values() As String   'valori letti nella modalità ricerca automatica dispositivi
     Dim ra_index As Integer
     Dim ra_addr As Integer
     Dim ra_addr_max As Integer
     Dim ra_total As Integer
     Dim ra_tent As Integer
-    ''' <summary>
-    ''' A Boolean field starts as False, so this one and offline read False until code sets them.
-    ''' </summary>
     Dim ra_newAddr As Boolean
     Dim offline As Boolean
-    ''' <summary>
-    ''' Starts at 0 until assigned.
-    ''' </summary>
     Dim fw As Integer
 
     Private components As System.ComponentModel.IContainer
