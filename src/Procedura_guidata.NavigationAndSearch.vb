@@ -562,13 +562,12 @@ Partial Public Class Procedura_guidata
         ra_tent += 1
 
         Dim s As String = ra_values(ra_index)
-        Dim baud As String = s.Substring(0, s.IndexOf(","))
-        Dim i As Integer = Integer.Parse(baud)
+        Dim i As Integer = Integer.Parse(s.Substring(0, s.IndexOf(",")))
         s = s.Substring(s.IndexOf(",") + 1)
 
         ' The first field is an index into cmbModbusBaud. The baud value is the text before the
         ' space in that item.
-        baud = cmbModbusBaud.Items(Integer.Parse(baud))
+        Dim baud As String = cmbModbusBaud.Items(i)
         baud = baud.Substring(0, baud.IndexOf(" "))
         Dim par As String = s.Substring(0, s.IndexOf(","))
         s = s.Substring(s.IndexOf(",") + 1)
